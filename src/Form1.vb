@@ -1,0 +1,205 @@
+Imports ComponentFactory.Krypton.Toolkit
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports System
+
+Partial Public Class Form1
+    Inherits KryptonForm
+
+    Public aktivováno As SByte
+    ''' <summary>
+    ''' One reader per list, chosen by the text of lblZdrojPoložky.
+    ''' </summary>
+    Dim iniItems, iniBlocked, iniDelayed As Gold_StartupControl.workIni.IniReader
+
+    Friend WithEvents lblZdrojPoložky As KryptonLabel
+    Friend WithEvents lblNázev As KryptonLabel
+
+    '==========================================================================================================================
+    'subroutines
+    '==========================================================================================================================
+    Private Sub KryptonButton85_Click(sender As System.Object, e As System.EventArgs)
+        ' When aktivováno is 0, only the state is shown and nothing is removed.
+        If aktivováno = 0 Then : NeaktivovánoZobrazitStav() : Exit Sub : End If
+        ' Only a Yes answer continues; any other answer leaves without touching the registry, the
+        ' files or the list.
+        If KryptonMessageBox.Show("Opravdu odstranit zvolenou položku?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+        Else
+            Exit Sub
+        End If
+        'Odstranit ze spuštění
+        'Odstranit záznam z Registr
+        Select Case lblZdrojPoložky.Text()
+            ' Blocked entries live beside the live ones: the registry key name and the folder name
+            ' both get a "-" suffix, so Windows does not run them.
+            Case "Blocked"
+                Dim output As Boolean = True
+                ' Each list has its own INI reader, with one section per entry name; "from" holds
+                ' the origin code RA, RC, FA or FC.
+                Dim odkud As String = iniBlocked.ReadString(lblNázev.Text, "from", Nothing)
+                ' If the entry has no "from" value, odkud is Nothing, no case matches, nothing is
+                ' deleted and only the reload happens.
+                Select Case odkud
+                    Case "RA"
+                        Try
+                            ' OpenSubKey returns Nothing when the key is missing, and DeleteValue
+                            ' throws when the value is missing; both end in the catch below.
+                            ' Writing under LocalMachine usually needs elevated rights.
+                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "RC"
+                        Try
+                            ' RC is the same deletion under CurrentUser instead of LocalMachine.
+                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FA"
+                        'LM - Spuštění
+                        Dim location As String
+                        ' FA is the all-users startup folder, read from the HKLM Shell Folders
+                        ' value. The default "nothing" is used only when that value is absent.
+                        location = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", "Common Startup", "nothing"))
+                        Try
+                            ' The result is discarded; the call only probes whether the folder can
+                            ' be listed.
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+                            output = False
+                        End Try
+                        Try
+                            ' The path is built by appending the suffix to the folder, e.g.
+                            ' "...\Startup" becomes "...\Startup-\name". The file goes to the
+                            ' Recycle Bin, so it can be restored.
+                            My.Computer.FileSystem.DeleteFile(location & "-\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FC"
+                        ' FC is the current user's Startup folder. Here a failed probe is silently
+                        ' ignored.
+                        Dim location As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Startup)
+                        Try
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+                        End Try
+                        Try
+                            My.Computer.FileSystem.DeleteFile(location & "-\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                End Select
+            Case "Allowed"
+                Dim output As Boolean = True
+                Dim odkud As String = iniItems.ReadString(lblNázev.Text, "from", Nothing)
+                Select Case odkud
+                    Case "RA"
+                        Try
+                            ' Allowed entries are removed from the real Run key, so this stops the
+                            ' program from starting.
+                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "RC"
+                        Try
+                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FA"
+                        'LM - Spuštění
+                        Dim location As String
+                        location = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", "Common Startup", "nothing"))
+                        Try
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+                            output = False
+                        End Try
+                        Try
+                            ' Allowed entries use the plain folder with no suffix.
+                            My.Computer.FileSystem.DeleteFile(location & "\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FC"
+                        Dim location As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Startup)
+                        Try
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+
+                        End Try
+                        Try
+                            My.Computer.FileSystem.DeleteFile(location & "\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                End Select
+            ' Delayed entries use a "D" suffix instead, as in RunD and the Startup folder name
+            ' plus "D".
+            Case "Delayed"
+                Dim output As Boolean = True
+                Dim odkud As String = iniDelayed.ReadString(lblNázev.Text, "from", Nothing)
+                Select Case odkud
+                    Case "RA"
+                        Try
+                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "RC"
+                        Try
+                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True).DeleteValue(lblNázev.Text)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FA"
+                        'LM - Spuštění
+                        Dim location As String
+                        location = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", "Common Startup", "nothing"))
+                        Try
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+                            output = False
+                        End Try
+                        Try
+                            My.Computer.FileSystem.DeleteFile(location & "D\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            output = False
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    Case "FC"
+                        Dim location As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Startup)
+                        Try
+                            My.Computer.FileSystem.GetFiles(location)
+                        Catch ex As Exception
+
+                        End Try
+                        Try
+                            My.Computer.FileSystem.DeleteFile(location & "D\" & lblNázev.Text, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                        Catch ex As Exception
+                            KryptonMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                End Select
+        End Select
+        ' Runs on every confirmed path, even when nothing matched or a delete failed, so the list
+        ' is rebuilt from what is actually on disk and in the registry.
+        LoadAll()
+    End Sub
+
+    '==========================================================================================================================
+    'defs
+    '==========================================================================================================================
+    Private Sub XtraTabControl1_Click(sender As System.Object, e As System.EventArgs)
+    End Sub
+End Class
