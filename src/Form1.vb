@@ -18,7 +18,7 @@ Partial Public Class Form1
     '==========================================================================================================================
     'subroutines
     '==========================================================================================================================
-    Private Sub KryptonButton85_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub KryptonButton85_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton85.Click
         ' When aktivováno is 0, only the state is shown and nothing is removed.
         If aktivováno = 0 Then : NeaktivovánoZobrazitStav() : Exit Sub : End If
         ' Only a Yes answer continues; any other answer leaves without touching the registry, the
@@ -197,6 +197,58 @@ Partial Public Class Form1
         LoadAll()
     End Sub
 
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LoadAll()
+    End Sub
+
+    ' Choosing an entry in one of the lists names its list and the entry for the remove button.
+    Private Sub Seznam_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles lbAllowed.SelectedIndexChanged, lbBlocked.SelectedIndexChanged, lbDelayed.SelectedIndexChanged
+        If sender.SelectedItem Is Nothing Then Exit Sub
+        lblZdrojPoložky.Text = sender.Tag
+        lblNázev.Text = sender.SelectedItem
+    End Sub
+
+    ' Rebuilds the three lists and their INI files from the registry and the Startup folders.
+    Public Sub LoadAll()
+        iniItems = NačístSeznam(lbAllowed, "tempItems.ini", "")
+        iniBlocked = NačístSeznam(lbBlocked, "tempBlocked.ini", "-")
+        iniDelayed = NačístSeznam(lbDelayed, "tempDelayed.ini", "D")
+    End Sub
+
+    ' Fills one list with the values under the Run key + přípona of HKLM (RA) and HKCU (RC) and the
+    ' files in the all-users (FA) and the user's (FC) Startup folder + přípona, and writes each
+    ' entry's origin as "from" into a new INI file.
+    Private Function NačístSeznam(seznam As ListBox, soubor As String, přípona As String) As Gold_StartupControl.workIni.IniReader
+        Try
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & soubor)
+        Catch ex As Exception
+        End Try
+        Dim ini As New Gold_StartupControl.workIni.IniReader(My.Application.Info.DirectoryPath & "\" & soubor)
+        seznam.Items.Clear()
+        For Each odkud In {"RA", "RC", "FA", "FC"}
+            Try
+                Dim názvy As String()
+                If odkud.StartsWith("R") Then
+                    názvy = If(odkud = "RA", My.Computer.Registry.LocalMachine, My.Computer.Registry.CurrentUser).OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run" & přípona).GetValueNames()
+                Else
+                    Dim složka As String = If(odkud = "FA", My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders", "Common Startup", "nothing"), Environment.GetFolderPath(Environment.SpecialFolder.Startup))
+                    názvy = Array.ConvertAll(IO.Directory.GetFiles(složka & přípona), AddressOf IO.Path.GetFileName)
+                End If
+                For Each název In názvy
+                    seznam.Items.Add(název)
+                    ini.Write(název, "from", odkud)
+                Next
+            Catch ex As Exception
+            End Try
+        Next
+        Return ini
+    End Function
+
+    ' Shows that the program is not activated.
+    Private Sub NeaktivovánoZobrazitStav()
+        KryptonMessageBox.Show("Program není aktivován.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
     '==========================================================================================================================
     'defs
     '==========================================================================================================================
