@@ -40,6 +40,7 @@ Partial Class Starter
         Me.panMoveBig = New ComponentFactory.Krypton.Toolkit.KryptonGroup
         Me.KryptonHeader14 = New ComponentFactory.Krypton.Toolkit.KryptonHeader
         Me.ButtonSpecAny1 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+        Me.ButtonSpecAny2 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny
         Me.lblCesta = New ComponentFactory.Krypton.Toolkit.KryptonLabel
         Me.KryptonLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
         Me.KryptonBorderEdge3 = New ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
@@ -202,7 +203,7 @@ Partial Class Starter
         '
         'KryptonHeader14
         '
-        Me.KryptonHeader14.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.ButtonSpecAny1})
+        Me.KryptonHeader14.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.ButtonSpecAny1, Me.ButtonSpecAny2})
         Me.KryptonHeader14.Dock = System.Windows.Forms.DockStyle.Top
         Me.KryptonHeader14.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader14.Name = "KryptonHeader14"
@@ -220,6 +221,11 @@ Partial Class Starter
         Me.ButtonSpecAny1.Image = CType(resources.GetObject("ButtonSpecAny1.Image"), System.Drawing.Image)
         Me.ButtonSpecAny1.KryptonContextMenu = Me.myGoldKontextMenu
         Me.ButtonSpecAny1.UniqueName = "912AEABDCBAE4605BEB953109DF09C33"
+        '
+        'ButtonSpecAny2
+        '
+        Me.ButtonSpecAny2.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.Close
+        Me.ButtonSpecAny2.UniqueName = "5C7D1E0A3B2F4E8C9A6D0B1C2E3F4A5B"
         '
         'lblCesta
         '
@@ -517,5 +523,6 @@ Partial Class Starter
     Friend WithEvents lblCesta As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonHeader14 As ComponentFactory.Krypton.Toolkit.KryptonHeader
     Friend WithEvents ButtonSpecAny1 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents ButtonSpecAny2 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
 
 End Class

@@ -48,7 +48,7 @@ Public Class Starter
             End If
             ListBox1.Items.Add(delaySOOO & " " & lbDelay.Items.Item(i))
         Next
-        If ListBox1.Items(0) = "000 " Then
+        If ListBox1.Items.Count = 0 OrElse ListBox1.Items(0) = "000 " Then
             Exit Sub
         End If
         Me.Opacity = 1
@@ -321,7 +321,7 @@ Public Class Starter
     End Function
 
 
-    Private Sub ButtonSpecAny2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSpecAny2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSpecAny2.Click
         If KryptonMessageBox.Show("Opravdu chcete zrušit spouštění?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Me.Close()
         End If
@@ -343,7 +343,7 @@ Public Class Starter
 
     Private Sub cmiRozšířeníNaPlochu_Click(sender As System.Object, e As System.EventArgs) Handles cmiRozšířeníNaPlochu.Click
         Try
-            Process.Start(My.Application.Info.DirectoryPath & "\Gold! StartupControl.exe")
+            Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "Gold! StartupControl.exe"))
         Catch ex As Exception
             KryptonMessageBox.Show("Chyba: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
