@@ -32,7 +32,8 @@ Module Pomůcky
                                          If box.GetType().Name <> "MessageBoxForm" OrElse zodpovězené.Contains(box) Then Continue For
                                          zodpovězené.Add(box)
                                          texty.Add(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                                         box.Controls.OfType(Of Button).First(Function(b) b.Text = odpovědi(texty.Count - 1)).PerformClick()
+                                         Dim tlačítko = box.Controls.OfType(Of Button).FirstOrDefault(Function(b) texty.Count <= odpovědi.Length AndAlso b.Text = odpovědi(texty.Count - 1))
+                                         If tlačítko Is Nothing Then box.Close() Else tlačítko.PerformClick()
                                          Exit For
                                      Next
                                  End Sub
