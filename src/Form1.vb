@@ -197,7 +197,6 @@ Partial Public Class Form1
         LoadAll()
     End Sub
 
-
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         LoadAll()
     End Sub
@@ -220,11 +219,12 @@ Partial Public Class Form1
     ' files in the all-users (FA) and the user's (FC) Startup folder + přípona, and writes each
     ' entry's origin as "from" into a new INI file.
     Private Function NačístSeznam(seznam As ListBox, soubor As String, přípona As String) As Gold_StartupControl.workIni.IniReader
+        Dim cesta As String = My.Application.Info.DirectoryPath & "\" & soubor
         Try
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & soubor)
+            My.Computer.FileSystem.DeleteFile(cesta)
         Catch ex As Exception
         End Try
-        Dim ini As New Gold_StartupControl.workIni.IniReader(My.Application.Info.DirectoryPath & "\" & soubor)
+        Dim ini As New Gold_StartupControl.workIni.IniReader(cesta)
         seznam.Items.Clear()
         For Each odkud In {"RA", "RC", "FA", "FC"}
             Try

@@ -10,8 +10,7 @@ Public Class Form1Tests
             If IO.Directory.Exists(dočasná & složkaPřípona) Then IO.Directory.Delete(dočasná & složkaPřípona, True)
             IO.Directory.CreateDirectory(dočasná & složkaPřípona)
         Next
-        commonStartup = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(ShellFolders).GetValue("Common Startup")
-        Registr(Microsoft.Win32.Registry.LocalMachine, ShellFolders, "Common Startup", dočasná)
+        commonStartup = NastavitCommonStartup(dočasná)
         Registr(Microsoft.Win32.Registry.CurrentUser, Run, "TestRC", "C:\rc.exe")
     End Sub
 
@@ -21,16 +20,15 @@ Public Class Form1Tests
         Registr(Microsoft.Win32.Registry.CurrentUser, Run, "TestRC", Nothing)
         Registr(Microsoft.Win32.Registry.LocalMachine, Run & "-", "TestRA", Nothing)
         Registr(Microsoft.Win32.Registry.CurrentUser, Run & "D", "TestRCD", Nothing)
-        Registr(Microsoft.Win32.Registry.LocalMachine, ShellFolders, "Common Startup", commonStartup)
+        NastavitCommonStartup(commonStartup)
     End Sub
 
-    Private Function Otevřít(ByVal aktivováno As SByte) As Form1
+    Private Sub Otevřít(ByVal aktivováno As SByte)
         form = New Form1
         form.aktivováno = aktivováno
         form.Show()
         Application.DoEvents()
-        Return form
-    End Function
+    End Sub
 
     ''' <summary>Chooses the entry in the list and presses remove, answering the boxes that come.</summary>
     Private Function Odstranit(ByVal seznam As ListBox, ByVal název As String, ParamArray ByVal odpovědi As String()) As List(Of String)

@@ -1,7 +1,6 @@
 ''' <summary>What the tests need to drive the forms as a user does, and to set up the registry and files.</summary>
 Module Pomůcky
     Public ReadOnly Složka As String = IO.Path.GetDirectoryName(GetType(Starter).Assembly.Location)
-    Public Const ShellFolders As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders"
 
     ''' <summary>Sets a registry value, or removes it where hodnota is Nothing, and saves the key at once,
     ''' so that a program started now sees it.</summary>
@@ -10,6 +9,14 @@ Module Pomůcky
             If hodnota Is Nothing Then otevřený.DeleteValue(název, False) Else otevřený.SetValue(název, hodnota)
         End Using
     End Sub
+
+    ''' <summary>Points the all-users Startup folder (Shell Folders "Common Startup") at the folder given,
+    ''' or removes the value where it is Nothing; gives the value it had.</summary>
+    Public Function NastavitCommonStartup(ByVal složka As Object) As Object
+        Const ShellFolders As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\Shell Folders"
+        NastavitCommonStartup = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(ShellFolders).GetValue("Common Startup")
+        Registr(Microsoft.Win32.Registry.LocalMachine, ShellFolders, "Common Startup", složka)
+    End Function
 
     ''' <summary>Runs the message loop until the condition holds or the seconds pass.</summary>
     Public Function Čekat(ByVal podmínka As Func(Of Boolean), ByVal sekundy As Double) As Boolean

@@ -9,10 +9,11 @@ Public Class StarterTests
         For Each soubor In {"SaveD.ini", "set.ini", "tempDelayed.ini"}
             IO.File.Delete(IO.Path.Combine(Složka, soubor))
         Next
-        If IO.Directory.Exists(dočasná) Then IO.Directory.Delete(dočasná, True)
-        IO.Directory.CreateDirectory(dočasná & "D")
-        commonStartup = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(ShellFolders).GetValue("Common Startup")
-        Registr(Microsoft.Win32.Registry.LocalMachine, ShellFolders, "Common Startup", dočasná)
+        For Each složkaPřípona In {"", "D"}
+            If IO.Directory.Exists(dočasná & složkaPřípona) Then IO.Directory.Delete(dočasná & složkaPřípona, True)
+            IO.Directory.CreateDirectory(dočasná & složkaPřípona)
+        Next
+        commonStartup = NastavitCommonStartup(dočasná)
     End Sub
 
     <TearDown>
@@ -21,14 +22,13 @@ Public Class StarterTests
         For Each název In {"TestAlfa", "TestBeta"}
             Registr(Microsoft.Win32.Registry.CurrentUser, RunD, název, Nothing)
         Next
-        Registr(Microsoft.Win32.Registry.LocalMachine, ShellFolders, "Common Startup", commonStartup)
-        IO.Directory.Delete(dočasná & "D", True)
+        NastavitCommonStartup(commonStartup)
     End Sub
 
     ''' <summary>Puts a delayed entry under HKCU RunD and its section into SaveD.ini: after its delay,
     ''' touch creates the file that its argument names.</summary>
     Private Function Položka(ByVal název As String, ByVal zpoždění As Integer) As String
-        Dim soubor As String = IO.Path.Combine(dočasná & "D", název & ".txt")
+        Dim soubor As String = IO.Path.Combine(dočasná, název & ".txt")
         Registr(Microsoft.Win32.Registry.CurrentUser, RunD, název, """C:\Program Files\" & název & "\app.exe"" -min")
         Dim saveD As New workIni.IniReader(IO.Path.Combine(Složka, "SaveD.ini"))
         saveD.Write(název, "Del", zpoždění)
@@ -37,12 +37,11 @@ Public Class StarterTests
         Return soubor
     End Function
 
-    Private Function Spustit() As Starter
+    Private Sub Spustit()
         starter = New Starter
         starter.Show()
         Application.DoEvents()
-        Return starter
-    End Function
+    End Sub
 
     <Test>
     Public Sub S1_LaunchesEachDelayedEntryAtItsSecondInDelayOrderAndCloses()
