@@ -1,12 +1,12 @@
 ' Stand-in for DevExpress's ImageSlider, a commercial control that is not served here: it shows one
 ' image of its Images at a time. Look-and-feel and animation settings are accepted and not used.
-Namespace DevExpress.Utils.Drawing
+Namespace Global.DevExpress.Utils.Drawing
     Public Enum ImageLayoutMode
         Squeeze
     End Enum
 End Namespace
 
-Namespace DevExpress.XtraEditors.Controls
+Namespace Global.DevExpress.XtraEditors.Controls
 
     Public Class LookAndFeelSettings
         Public SkinName As String

@@ -1,7 +1,7 @@
 ' Stand-in for ComponentFactory.Krypton.Toolkit, a WinForms toolkit that is not served here: only the
 ' types and members that this program uses, as plain Windows Forms controls. Palette, style and State*
 ' settings are accepted and not drawn.
-Namespace ComponentFactory.Krypton.Toolkit
+Namespace Global.ComponentFactory.Krypton.Toolkit
 
     Public Enum LabelStyle
         ItalicControl
