@@ -6,11 +6,7 @@ Public Class Form1Tests
 
     <SetUp>
     Public Sub Založit()
-        For Each složkaPřípona In {"", "D"}
-            If IO.Directory.Exists(dočasná & složkaPřípona) Then IO.Directory.Delete(dočasná & složkaPřípona, True)
-            IO.Directory.CreateDirectory(dočasná & složkaPřípona)
-        Next
-        commonStartup = NastavitCommonStartup(dočasná)
+        commonStartup = PrázdnáCommonStartup(dočasná)
         Registr(Microsoft.Win32.Registry.CurrentUser, Run, "TestRC", "C:\rc.exe")
     End Sub
 

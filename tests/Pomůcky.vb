@@ -10,6 +10,16 @@ Module Pomůcky
         End Using
     End Sub
 
+    ''' <summary>Makes the folder and its twin with "D" new and empty and points the all-users Startup
+    ''' folder at it; gives the value that this had.</summary>
+    Public Function PrázdnáCommonStartup(ByVal dočasná As String) As Object
+        For Each přípona In {"", "D"}
+            If IO.Directory.Exists(dočasná & přípona) Then IO.Directory.Delete(dočasná & přípona, True)
+            IO.Directory.CreateDirectory(dočasná & přípona)
+        Next
+        Return NastavitCommonStartup(dočasná)
+    End Function
+
     ''' <summary>Points the all-users Startup folder (Shell Folders "Common Startup") at the folder given,
     ''' or removes the value where it is Nothing; gives the value it had.</summary>
     Public Function NastavitCommonStartup(ByVal složka As Object) As Object

@@ -9,11 +9,7 @@ Public Class StarterTests
         For Each soubor In {"SaveD.ini", "set.ini", "tempDelayed.ini"}
             IO.File.Delete(IO.Path.Combine(Složka, soubor))
         Next
-        For Each složkaPřípona In {"", "D"}
-            If IO.Directory.Exists(dočasná & složkaPřípona) Then IO.Directory.Delete(dočasná & složkaPřípona, True)
-            IO.Directory.CreateDirectory(dočasná & složkaPřípona)
-        Next
-        commonStartup = NastavitCommonStartup(dočasná)
+        commonStartup = PrázdnáCommonStartup(dočasná)
     End Sub
 
     <TearDown>
