@@ -83,7 +83,8 @@ Namespace workIni
         Public Function GetSectionNames() As List(Of String)
             Dim names As New List(Of String)
             For Each line In ReadLines()
-                If SectionName(line) IsNot Nothing Then names.Add(SectionName(line))
+                Dim name As String = SectionName(line)
+                If name IsNot Nothing Then names.Add(name)
             Next
             Return names
         End Function
