@@ -45,7 +45,9 @@ Partial Public Class Form1
                             ' OpenSubKey returns Nothing when the key is missing, and DeleteValue
                             ' throws when the value is missing; both end in the catch below.
                             ' Writing under LocalMachine usually needs elevated rights.
-                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -53,7 +55,9 @@ Partial Public Class Form1
                     Case "RC"
                         Try
                             ' RC is the same deletion under CurrentUser instead of LocalMachine.
-                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run-", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -102,14 +106,18 @@ Partial Public Class Form1
                         Try
                             ' Allowed entries are removed from the real Run key, so this stops the
                             ' program from starting.
-                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
                     Case "RC"
                         Try
-                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -151,14 +159,18 @@ Partial Public Class Form1
                 Select Case odkud
                     Case "RA"
                         Try
-                            My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
                     Case "RC"
                         Try
-                            My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True).DeleteValue(lblNázev.Text)
+                            Using klíč = My.Computer.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\RunD", True)
+                                klíč.DeleteValue(lblNázev.Text)
+                            End Using
                         Catch ex As Exception
                             output = False
                             KryptonMessageBox.Show("Chyba: " & ex.Message(), Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
