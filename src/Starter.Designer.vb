@@ -34,9 +34,9 @@ Partial Class Starter
         Me.myGoldKontextMenu = New ComponentFactory.Krypton.Toolkit.KryptonContextMenu
         Me.KryptonContextMenuHeading2 = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuHeading
         Me.KryptonContextMenuItems4 = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
-        Me.cmiRozšířeníNaPlochu = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-        Me.cmiZvýrazněníUpomínek = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-        Me.cmiSvátky = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+        Me.cmiSpustitHlavníProgram = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+        Me.cmiPřerušitSpouštění = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+        Me.cmiUzavřítStarter = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
         Me.panMoveBig = New ComponentFactory.Krypton.Toolkit.KryptonGroup
         Me.KryptonHeader14 = New ComponentFactory.Krypton.Toolkit.KryptonHeader
         Me.ButtonSpecAny1 = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny
@@ -142,19 +142,19 @@ Partial Class Starter
         '
         'KryptonContextMenuItems4
         '
-        Me.KryptonContextMenuItems4.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.cmiRozšířeníNaPlochu, Me.cmiZvýrazněníUpomínek, Me.cmiSvátky})
+        Me.KryptonContextMenuItems4.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.cmiSpustitHlavníProgram, Me.cmiPřerušitSpouštění, Me.cmiUzavřítStarter})
         '
-        'cmiRozšířeníNaPlochu
+        'cmiSpustitHlavníProgram
         '
-        Me.cmiRozšířeníNaPlochu.Text = "Spustit hlavní program"
+        Me.cmiSpustitHlavníProgram.Text = "Spustit hlavní program"
         '
-        'cmiZvýrazněníUpomínek
+        'cmiPřerušitSpouštění
         '
-        Me.cmiZvýrazněníUpomínek.Text = "Přerušit spouštění"
+        Me.cmiPřerušitSpouštění.Text = "Přerušit spouštění"
         '
-        'cmiSvátky
+        'cmiUzavřítStarter
         '
-        Me.cmiSvátky.Text = "Uzavřít Starter"
+        Me.cmiUzavřítStarter.Text = "Uzavřít Starter"
         '
         'panMoveBig
         '
@@ -498,9 +498,9 @@ Partial Class Starter
     Friend WithEvents myGoldKontextMenu As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
     Friend WithEvents KryptonContextMenuHeading2 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuHeading
     Friend WithEvents KryptonContextMenuItems4 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
-    Friend WithEvents cmiRozšířeníNaPlochu As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents cmiZvýrazněníUpomínek As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents cmiSvátky As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents cmiSpustitHlavníProgram As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents cmiPřerušitSpouštění As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents cmiUzavřítStarter As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents panMoveBig As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents KryptonDropButton1 As ComponentFactory.Krypton.Toolkit.KryptonDropButton
     Friend WithEvents KryptonLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLabel

@@ -332,16 +332,16 @@ Public Class Starter
     End Sub
 
 
-    Private Sub cmiSvátky_Click(sender As System.Object, e As System.EventArgs) Handles cmiSvátky.Click
+    Private Sub cmiUzavřítStarter_Click(sender As System.Object, e As System.EventArgs) Handles cmiUzavřítStarter.Click
         Me.Close()
     End Sub
 
-    Private Sub cmiZvýrazněníUpomínek_Click(sender As System.Object, e As System.EventArgs) Handles cmiZvýrazněníUpomínek.Click
+    Private Sub cmiPřerušitSpouštění_Click(sender As System.Object, e As System.EventArgs) Handles cmiPřerušitSpouštění.Click
         Timer1.Enabled = False
         lblChyba.Text = "Spouštění přerušeno uživatelem"
     End Sub
 
-    Private Sub cmiRozšířeníNaPlochu_Click(sender As System.Object, e As System.EventArgs) Handles cmiRozšířeníNaPlochu.Click
+    Private Sub cmiSpustitHlavníProgram_Click(sender As System.Object, e As System.EventArgs) Handles cmiSpustitHlavníProgram.Click
         Try
             Process.Start(IO.Path.Combine(My.Application.Info.DirectoryPath, "Gold! StartupControl.exe"))
         Catch ex As Exception

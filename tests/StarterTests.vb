@@ -115,7 +115,7 @@ Public Class StarterTests
     Public Sub S2_StartsTheMainProgramOrShowsTheError()
         Položka("TestAlfa", 100)
         Spustit()
-        starter.cmiRozšířeníNaPlochu.PerformClick()
+        starter.cmiSpustitHlavníProgram.PerformClick()
         ' The main program, once loaded, rebuilds tempDelayed.ini with "from" alone.
         Dim tempDelayed As New workIni.IniReader(IO.Path.Combine(Složka, "tempDelayed.ini"))
         Assert.IsTrue(Čekat(Function() tempDelayed.ReadString("TestAlfa", "from", Nothing) = "RC" AndAlso tempDelayed.ReadString("TestAlfa", "path", Nothing) Is Nothing, 15))
@@ -123,7 +123,7 @@ Public Class StarterTests
         Dim exe As String = IO.Path.Combine(Složka, "Gold! StartupControl.exe")
         IO.File.Move(exe, exe & ".pryč")
         Try
-            Dim texty = Odpovědět(Sub() starter.cmiRozšířeníNaPlochu.PerformClick(), "OK")
+            Dim texty = Odpovědět(Sub() starter.cmiSpustitHlavníProgram.PerformClick(), "OK")
             StringAssert.StartsWith("Chyba: ", texty.Single())
         Finally
             IO.File.Move(exe & ".pryč", exe)
@@ -139,7 +139,7 @@ Public Class StarterTests
     Public Sub S3_InterruptStopsLaunching()
         Dim alfa As String = Položka("TestAlfa", 1)
         Spustit()
-        starter.cmiZvýrazněníUpomínek.PerformClick()
+        starter.cmiPřerušitSpouštění.PerformClick()
         Assert.AreEqual("Spouštění přerušeno uživatelem", starter.lblChyba.Text)
         Čekat(Function() False, 5)
         Assert.IsFalse(IO.File.Exists(alfa))
@@ -150,7 +150,7 @@ Public Class StarterTests
     Public Sub S4_CloseMenuClosesStarter()
         Položka("TestAlfa", 100)
         Spustit()
-        starter.cmiSvátky.PerformClick()
+        starter.cmiUzavřítStarter.PerformClick()
         Assert.IsTrue(starter.IsDisposed)
     End Sub
 
