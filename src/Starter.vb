@@ -40,13 +40,13 @@ Public Class Starter
         Next
 
         For i = 0 To lbDelay.Items.Count - 1
-            Dim delaySOOO As String = iniSaveD.ReadInteger(lbDelay.Items.Item(i), "Del", 0)
-            If delaySOOO < 10 Then
-                delaySOOO = "00" & delaySOOO
-            ElseIf delaySOOO < 100 Then
-                delaySOOO = "0" & delaySOOO
+            Dim delay As String = iniSaveD.ReadInteger(lbDelay.Items.Item(i), "Del", 0)
+            If delay < 10 Then
+                delay = "00" & delay
+            ElseIf delay < 100 Then
+                delay = "0" & delay
             End If
-            ListBox1.Items.Add(delaySOOO & " " & lbDelay.Items.Item(i))
+            ListBox1.Items.Add(delay & " " & lbDelay.Items.Item(i))
         Next
         If ListBox1.Items.Count = 0 OrElse ListBox1.Items(0) = "000 " Then
             Exit Sub
