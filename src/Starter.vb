@@ -192,17 +192,15 @@ Public Class Starter
 
 
 
-        Dim seky(1) As String
-        seky(0) = lblSekunda.Text
-        If seky(0) < 10 Then
-            seky(0) = "00" & seky(0)
-        ElseIf seky(0) < 100 Then
-            seky(0) = "0" & seky(0)
+        Dim seky As String = lblSekunda.Text
+        If seky < 10 Then
+            seky = "00" & seky
+        ElseIf seky < 100 Then
+            seky = "0" & seky
         End If
-        seky(1) = seky(0)
         For b = 0 To ListBox1.Items.Count - 1
-            KryptonLabel1.Text = ListBox1.Items.Item(b).ToString.Substring(0, 3) & vbNewLine & seky(0)
-            If ListBox1.Items.Item(b).ToString.Substring(0, 3) = seky(0) Then
+            KryptonLabel1.Text = ListBox1.Items.Item(b).ToString.Substring(0, 3) & vbNewLine & seky
+            If ListBox1.Items.Item(b).ToString.Substring(0, 3) = seky Then
                 lastStart += 1
                 Try
                     lblNázev.Text = ListBox1.Items(lastStart).ToString.Remove(0, 4)
