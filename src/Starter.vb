@@ -306,10 +306,8 @@ Public Class Starter
 
     Public Function iconimage(ByVal path As String, ByVal width As Integer, ByVal height As Integer) As Image
         Try
-            Dim jpgFileIcon As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(path)
-            iconimage = jpgFileIcon.ToBitmap
-            Dim originalImage As Image = iconimage
-            iconimage = New Bitmap(originalImage, width, height)
+            Dim fileIcon As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(path)
+            iconimage = New Bitmap(fileIcon.ToBitmap, width, height)
 
             ikona = iconimage
 
